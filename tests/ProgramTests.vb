@@ -1,8 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-Imports System.Windows.Forms
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
